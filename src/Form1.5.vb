@@ -7,6 +7,21 @@ Imports Microsoft.Office.Interop.Excel
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    Dim bytlen As Integer
+    Dim recBuf(260) As Byte
+    Dim Flag_recok As Byte
+    ''' <summary>
+    ''' Decoded measurement block in V, A, ℃ and Ah as shown; the alarm words stay raw bit maps.
+    ''' </summary>
+    Dim BVReal, BI_RealV, BI_Realg, CAPREAL As Single
+    Dim BI_Real, CAPREALH, CAPREALL As Integer
+    Dim CellVoltage(29) As Single
+    Dim TempPCB, TempCell1, TempCell2, TempCell3, TempCell4, TempCell5, TempCell6 As Single
+    Dim Cellmax, Cellmin, DeltaCell, MaxTemp, MinTemp, DeltaTemp As Single
+    Dim Cellmaxnum, Cellminnum, Cell_Num As Integer
+    Dim OV_CELL, OV_CELL2, UV_CELL, UV_CELL2, OV_CELLA, OV_CELLA2, UV_CELLA, UV_CELLA2 As Integer
+    Dim ALARM1, ALARM2, STATE As Integer
+
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim tmpi, tmpj As Integer
         Dim tempstrings As String
@@ -270,10 +285,9 @@ Partial Public Class Form1
                                 ' single Value2 assignment, which avoids a COM call per cell. The
                                 ' array is indexed (row, column) from 0.
                                 Dim tempreason As Array = Array.CreateInstance(GetType(String), Form9.DataGridView1.RowCount, Form9.DataGridView1.ColumnCount)
-                                ' The loop stops at RowCount - 2, so the last grid row is not read
-                                ' and its array slots stay Nothing. Every cell that is read must
-                                ' hold a value, because ToString on Nothing throws.
-                                For k = 0 To Form9.DataGridView1.RowCount - 2
+                                ' Every grid row is copied. Every cell must hold a value, because
+                                ' ToString on Nothing throws.
+                                For k = 0 To Form9.DataGridView1.RowCount - 1
                                     For col = 0 To Form9.DataGridView1.ColumnCount - 1
                                         tempreason.SetValue(Form9.DataGridView1.Rows(k).Cells(col).Value.ToString(), k, col)
                                     Next

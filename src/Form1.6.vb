@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
+    Friend WithEvents SerialPort1 As MonoSerialPort
 
     ''' <summary>
     ''' Clearing flag_checking stops the dialogs from restarting Timer1 when they close.

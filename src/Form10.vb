@@ -6,7 +6,7 @@ Public Class Form10
     Dim totaltickcount As Integer
     Dim RS485ID As Integer
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         buscmd = &H3
 
         Form1.Sendcmd(&H9303, 3, 1)
@@ -87,10 +87,6 @@ Public Class Form10
         Me.Timer1.Enabled = False
     End Sub
     Private Sub Form10_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
-    End Sub
-
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
     End Sub
 End Class

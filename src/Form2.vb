@@ -64,7 +64,7 @@ Public Class Form2
                 MsgBox("Open Successfully", MsgBoxStyle.Information, "OK！")
                 ' These controls are reached only if Open did not throw, so a failed open leaves
                 ' Form1's menus as they were.
-                Form1.地址设置ToolStripMenuItem.Enabled = False
+                Form1.地址设置ToolStripMenuItem.Enabled = True
                 Form1.Button1.Enabled = True
                 Form1.参数设置ToolStripMenuItem.Enabled = True
                 Form1.在线更新ToolStripMenuItem.Enabled = True

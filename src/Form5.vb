@@ -234,7 +234,7 @@ Public Class Form5
     ''' Accepts digits, backspace (Chr(8)) and one decimal point. The minus sign is refused, so only
     ''' non-negative values can be typed here.
     ''' </summary>
-    Private Sub TextBox33_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox33_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox33.KeyPress
         If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or e.KeyChar = "." Then
             If (e.KeyChar = ".") And InStr(TextBox33.Text, ".") > 0 Then
                 e.Handled = True
@@ -246,7 +246,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub TextBox4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
         If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or e.KeyChar = "." Then
             If (e.KeyChar = ".") And InStr(TextBox4.Text, ".") > 0 Then
                 e.Handled = True
@@ -258,7 +258,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub TextBox31_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox31_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox31.KeyPress
         If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or e.KeyChar = "." Then
             If (e.KeyChar = ".") And InStr(TextBox31.Text, ".") > 0 Then
                 e.Handled = True
@@ -274,7 +274,7 @@ Public Class Form5
     ''' Same as the high-temperature fields, but one minus sign is also accepted so that values
     ''' below zero can be typed. The minus can be placed at any position.
     ''' </summary>
-    Private Sub TextBox29_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox29_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox29.KeyPress
         If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Then
             If (e.KeyChar = ".") And InStr(TextBox29.Text, ".") > 0 Then
                 e.Handled = True
@@ -288,7 +288,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub TextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox2.KeyPress
         If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Then
             If (e.KeyChar = ".") And InStr(TextBox2.Text, ".") > 0 Then
                 e.Handled = True
@@ -302,7 +302,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub TextBox27_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox27_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox27.KeyPress
         If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Then
             If (e.KeyChar = ".") And InStr(TextBox27.Text, ".") > 0 Then
                 e.Handled = True
@@ -316,7 +316,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub TextBox32_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox32_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox32.KeyPress
         If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or e.KeyChar = "." Then
             If (e.KeyChar = ".") And InStr(TextBox32.Text, ".") > 0 Then
                 e.Handled = True
@@ -328,7 +328,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub TextBox3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox3.KeyPress
         If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or e.KeyChar = "." Then
             If (e.KeyChar = ".") And InStr(TextBox3.Text, ".") > 0 Then
                 e.Handled = True
@@ -340,7 +340,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub TextBox30_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox30_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox30.KeyPress
         If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or e.KeyChar = "." Then
             If (e.KeyChar = ".") And InStr(TextBox30.Text, ".") > 0 Then
                 e.Handled = True
@@ -352,7 +352,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub TextBox28_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox28_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox28.KeyPress
         If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Then
             If (e.KeyChar = ".") And InStr(TextBox28.Text, ".") > 0 Then
                 e.Handled = True
@@ -366,7 +366,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
         If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Then
             If (e.KeyChar = ".") And InStr(TextBox1.Text, ".") > 0 Then
                 e.Handled = True
@@ -380,7 +380,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub TextBox26_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox26_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox26.KeyPress
         If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Then
             If (e.KeyChar = ".") And InStr(TextBox26.Text, ".") > 0 Then
                 e.Handled = True
@@ -394,7 +394,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub TextBox7_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox7_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox7.KeyPress
         If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or e.KeyChar = "." Then
             If (e.KeyChar = ".") And InStr(TextBox7.Text, ".") > 0 Then
                 e.Handled = True
@@ -406,7 +406,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub TextBox5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox5.KeyPress
         If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or e.KeyChar = "." Then
             If (e.KeyChar = ".") And InStr(TextBox5.Text, ".") > 0 Then
                 e.Handled = True
@@ -418,7 +418,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub TextBox6_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox6_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox6.KeyPress
         If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or e.KeyChar = "." Then
             If (e.KeyChar = ".") And InStr(TextBox6.Text, ".") > 0 Then
                 e.Handled = True
@@ -430,7 +430,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub TextBox10_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox10_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox10.KeyPress
         If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Then
             If (e.KeyChar = ".") And InStr(TextBox10.Text, ".") > 0 Then
                 e.Handled = True
@@ -444,7 +444,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub TextBox8_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox8_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox8.KeyPress
         If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Then
             If (e.KeyChar = ".") And InStr(TextBox8.Text, ".") > 0 Then
                 e.Handled = True

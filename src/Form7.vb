@@ -24,8 +24,9 @@ Public Class Form7
             Dim mreader As BinaryReader = New BinaryReader(fs)
             mreader.BaseStream.Position = 0
             Dim cont() As Byte 'My content variable
-            ' Reads at most 49151 bytes; a shorter file returns fewer and the rest stays 0xFF.
-            cont = mreader.ReadBytes(49151)
+            ' Reads at most 49152 bytes, the 384 blocks of 128; a shorter file returns fewer and the
+            ' rest stays 0xFF.
+            cont = mreader.ReadBytes(49152)
             For i As Integer = 0 To cont.Length - 1
                 flashback(i) = cont(i)
             Next

@@ -96,8 +96,8 @@ Public Class Form9
             objSheet.Columns("ZS:ZS").ColumnWidth = 10
             objSheet.Columns("ZT:ZT").ColumnWidth = 10
             objStrValues = Array.CreateInstance(GetType(String), DataGridView1.RowCount, DataGridView1.ColumnCount)
-            ' This stops one row short of RowCount, so the last array row stays unset.
-            For iRowIndex = 0 To DataGridView1.RowCount - 2
+            ' Every grid row is copied into the array.
+            For iRowIndex = 0 To DataGridView1.RowCount - 1
                 For iColumnIndex = 0 To DataGridView1.ColumnCount - 1
                     ' A cell holding Nothing makes ToString throw, and the Catch then shows the
                     ' message with nothing saved.
