@@ -89,8 +89,6 @@ Public Class MonitorTests
     Public Sub MonitorTakesOnlyReplyFramesForItsAddressWithAGoodCrc()
         Reconnect(Nothing)
         Dim grid = F.Form9.DataGridView1
-        grid.Rows.Clear()
-        IndexofReal = 1
         Dim reply(90) As Byte
         reply(0) = 2
         reply(1) = 4
@@ -133,13 +131,11 @@ Public Class MonitorTests
 
     <Test>
     Public Sub ClosingTheWindowClosesThePort()
-        Dim port = F.Form1.SerialPort1
-        F.Form1.Close()
-        Assert.That(port.IsOpen, [Is].False)
-        ' A new main window, and the grids that its Load fills, for the tests after this one.
-        F.Form1 = Nothing
-        F.Form8 = Nothing
-        F.Form9 = Nothing
-        F.Form1.Show()
+        ' Seen as the window closes, before its disposal would close the port anyway.
+        Dim main = F.Form1
+        Dim openWhenClosed = True
+        AddHandler main.FormClosed, Sub() openWhenClosed = main.SerialPort1.IsOpen
+        main.Close()
+        Assert.That(openWhenClosed, [Is].False)
     End Sub
 End Class
