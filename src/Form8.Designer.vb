@@ -41,12 +41,12 @@ Partial Class Form8
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.ReadOnly = True
         Me.DataGridView1.RowTemplate.Height = 27
-        Me.DataGridView1.Size = New System.Drawing.Size(760, 390)
+        Me.DataGridView1.Size = New System.Drawing.Size(800, 390)
         Me.DataGridView1.TabIndex = 0
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(358, 436)
+        Me.Button1.Location = New System.Drawing.Point(378, 436)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(102, 43)
         Me.Button1.TabIndex = 1
@@ -57,7 +57,7 @@ Partial Class Form8
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(818, 490)
+        Me.ClientSize = New System.Drawing.Size(858, 490)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.DataGridView1)
         Me.Margin = New System.Windows.Forms.Padding(2)
