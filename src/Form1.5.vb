@@ -430,17 +430,6 @@ Partial Public Class Form1
 
                     TextBox84.Text = DeltaCell.ToString("F0")
                     TextBox58.Text = CAPREAL.ToString("F3")
-                    ' Negative temperatures are written as "-" plus the magnitude. The stored
-                    ' value is replaced by that magnitude.
-                    If (TempPCB >= 0) Then TextBox20.Text = TempPCB.ToString("F1") Else TempPCB = -TempPCB : TextBox20.Text = "-" + TempPCB.ToString("F1")
-                    If (TempCell1 >= 0) Then TextBox39.Text = TempCell1.ToString("F1") Else TempCell1 = -TempCell1 : TextBox39.Text = "-" + TempCell1.ToString("F1")
-                    If (TempCell2 >= 0) Then TextBox37.Text = TempCell2.ToString("F1") Else TempCell2 = -TempCell2 : TextBox37.Text = "-" + TempCell2.ToString("F1")
-                    If (TempCell3 >= 0) Then TextBox35.Text = TempCell3.ToString("F1") Else TempCell3 = -TempCell3 : TextBox35.Text = "-" + TempCell3.ToString("F1")
-                    ' TempCell4 to TempCell6 are logged to the grid but not displayed; their boxes
-                    ' are cleared on every pass.
-                    TextBox33.Text = ""
-                    TextBox31.Text = ""
-                    TextBox78.Text = ""
                     ' The spread covers cell sensors 1 to 3 only; the board temperature is not
                     ' included.
                     MaxTemp = TempCell1
@@ -453,6 +442,17 @@ Partial Public Class Form1
                     ' 28.5 - 25.0 = 3.5.
                     DeltaTemp = MaxTemp - MinTemp
                     TextBox85.Text = DeltaTemp.ToString("F1")
+                    ' Negative temperatures are written as "-" plus the magnitude. The stored
+                    ' value is replaced by that magnitude.
+                    If (TempPCB >= 0) Then TextBox20.Text = TempPCB.ToString("F1") Else TempPCB = -TempPCB : TextBox20.Text = "-" + TempPCB.ToString("F1")
+                    If (TempCell1 >= 0) Then TextBox39.Text = TempCell1.ToString("F1") Else TempCell1 = -TempCell1 : TextBox39.Text = "-" + TempCell1.ToString("F1")
+                    If (TempCell2 >= 0) Then TextBox37.Text = TempCell2.ToString("F1") Else TempCell2 = -TempCell2 : TextBox37.Text = "-" + TempCell2.ToString("F1")
+                    If (TempCell3 >= 0) Then TextBox35.Text = TempCell3.ToString("F1") Else TempCell3 = -TempCell3 : TextBox35.Text = "-" + TempCell3.ToString("F1")
+                    ' TempCell4 to TempCell6 are logged to the grid but not displayed; their boxes
+                    ' are cleared on every pass.
+                    TextBox33.Text = ""
+                    TextBox31.Text = ""
+                    TextBox78.Text = ""
                     TextBox56.Text = BVReal.ToString("F1")     '总压
                     ' The display writes the sign and the magnitude separately. For example, raw
                     ' 65526 gives 65536 - 65526 = 10, shown as "-1.0". BI_Real is overwritten with

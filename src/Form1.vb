@@ -97,10 +97,10 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' Runs once the window has closed, so the serial port is released on every close path, not
-    ''' only from a button.
+    ''' Runs as the window is closing, while it is still shown, so the serial port is released on
+    ''' every close path, not only from a button.
     ''' </summary>
-    Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         PortClose()
 
     End Sub

@@ -28,8 +28,8 @@ Public Class MonitorTests
               Function() F.Form1.TextBox56.Text = "52.9" And F.Form1.TextBox42.Text = "OV Alarm")
         Dim main = F.Form1
         Assert.That({main.LabelCell1.Text, main.TextBox2.Text, main.TextBox13.Text, main.TextBox9.Text, main.TextBox57.Text,
-                     main.TextBox59.Text, main.TextBox58.Text, main.TextBox20.Text, main.TextBox39.Text, main.TextBox84.Text, main.TextBox85.Text},
-                    [Is].EqualTo({"3.301", "3.365", "3.302", "0.000", "-5.2", "76", "86.400", "26.8", "25.3", "69", "0.6"}))
+                     main.TextBox59.Text, main.TextBox58.Text, main.TextBox20.Text, main.TextBox39.Text, main.TextBox35.Text, main.TextBox84.Text, main.TextBox85.Text},
+                    [Is].EqualTo({"3.301", "3.365", "3.302", "0.000", "-5.2", "76", "86.400", "26.8", "25.3", "-4.5", "69", "30.0"}))
         Assert.That({main.TextBox2.BackColor, main.TextBox19.BackColor, main.TextBox46.Text, main.TextBox60.Text},
                     [Is].EqualTo({Color.Red, Color.DodgerBlue, "Normal", "Connect"}))
         main.Button2.PerformClick()
@@ -130,12 +130,19 @@ Public Class MonitorTests
     End Sub
 
     <Test>
-    Public Sub ClosingTheWindowClosesThePort()
+    Public Sub ClosingTheWindowClosesThePortOrSaysItWasNotOpened()
         ' Seen as the window closes, before its disposal would close the port anyway.
         Dim main = F.Form1
         Dim openWhenClosed = True
         AddHandler main.FormClosed, Sub() openWhenClosed = main.SerialPort1.IsOpen
         main.Close()
-        Assert.That(openWhenClosed, [Is].False)
+        Assert.That(openWhenClosed Or Messages.Count > 0, [Is].False)
+        ' Without an open port, the message is shown over the window, which then closes.
+        Dim unopened = F.Form1
+        unopened.Show()
+        Dim saidWhileShown = False
+        AddHandler unopened.FormClosing, Sub() saidWhileShown = unopened.Visible And Messages.Contains("The serial port is not opened or the serial port is abnormal！")
+        Drive(Sub() unopened.Close(), Function() unopened.IsDisposed)
+        Assert.That(saidWhileShown)
     End Sub
 End Class
