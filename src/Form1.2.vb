@@ -162,8 +162,9 @@ Partial Public Class Form1
         Form9.DataGridView1.Columns(43).Width = 100
         Form9.DataGridView1.Columns(44).Width = 100
         Form9.DataGridView1.Columns(45).Width = 100
+        Form9.DataGridView1.Columns(46).Width = 100
 
-        For colIndex As Integer = 0 To 45
+        For colIndex As Integer = 0 To 46
             Form9.DataGridView1.Columns(colIndex).SortMode = DataGridViewColumnSortMode.NotSortable '禁止表头点击排序
             Form9.DataGridView1.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         Next

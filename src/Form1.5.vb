@@ -211,7 +211,7 @@ Partial Public Class Form1
                             If IndexofReal > 32000 Then
                                 '写入数据到xls
                                 Dim newFileName As String = System.Windows.Forms.Application.StartupPath & "\" & Format(Now(), "yyyyMMddHHmmss") & ".CSV"
-                                Dim xlA As Microsoft.Office.Interop.Excel.Application = New Microsoft.Office.Interop.Excel.ApplicationClass
+                                Dim xlA As Microsoft.Office.Interop.Excel.Application
                                 xlA = CreateObject("Excel.Application")   '创建Excel对象
                                 Dim xlBook As Microsoft.Office.Interop.Excel.Workbook
                                 Dim xlSheet As Microsoft.Office.Interop.Excel.Worksheet
@@ -285,11 +285,11 @@ Partial Public Class Form1
                                 ' single Value2 assignment, which avoids a COM call per cell. The
                                 ' array is indexed (row, column) from 0.
                                 Dim tempreason As Array = Array.CreateInstance(GetType(String), Form9.DataGridView1.RowCount, Form9.DataGridView1.ColumnCount)
-                                ' Every grid row is copied. Every cell must hold a value, because
-                                ' ToString on Nothing throws.
+                                ' Every grid row is copied; a cell holding Nothing is written as an
+                                ' empty string.
                                 For k = 0 To Form9.DataGridView1.RowCount - 1
                                     For col = 0 To Form9.DataGridView1.ColumnCount - 1
-                                        tempreason.SetValue(Form9.DataGridView1.Rows(k).Cells(col).Value.ToString(), k, col)
+                                        tempreason.SetValue(CStr(Form9.DataGridView1.Rows(k).Cells(col).Value), k, col)
                                     Next
                                 Next
                                 ' The range starts at row 2 under the header and spans RowCount
@@ -299,7 +299,7 @@ Partial Public Class Form1
                                 excould.Value2 = tempreason
                                 ' The workbook is closed before Quit so that Excel exits without
                                 ' an open book.
-                                xlBook.SaveAs(newFileName)
+                                xlBook.SaveAs(newFileName, XlFileFormat.xlCSV)
                                 xlSheet = Nothing
                                 xlBook.Close()
                                 xlBook = Nothing
@@ -1133,8 +1133,8 @@ Partial Public Class Form1
             End If      'flagrecok==1
         Catch ex As Exception
             ' Any exception in this handler lands here: serial errors, grid column names, Excel
-            ' automation, ToString on an empty cell. Polling stops until Timer1 is enabled again,
-            ' and the message always names the serial port.
+            ' automation. Polling stops until Timer1 is enabled again, and the message always names
+            ' the serial port.
             Timer1.Enabled = False
             If Chinese = False Then
                 MsgBox("The serial port is not opened or the serial port is abnormal！", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Error！")

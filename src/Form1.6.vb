@@ -66,9 +66,9 @@ Partial Public Class Form1
 
     Private Sub TextBox86_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox86.TextChanged
         Dim tx As Single
-        ' Empty text shows a message and keeps the current ID. Text that is not a number makes
-        ' CSng throw.
-        If TextBox86.Text = "" Then
+        ' Empty text, or text that is not a number such as a lone minus sign, shows a message
+        ' and keeps the current ID.
+        If Not IsNumeric(TextBox86.Text) Then
             MsgBox("数据不能为空", MsgBoxStyle.Information, "错误！")
             Exit Sub
         End If

@@ -20,7 +20,7 @@ Public Class Form10
     ''' are waiting, and gives up after about six ticks.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim bytecount As Byte
+        Dim bytecount As Integer
 
         tickcount2 = tickcount2 + 1
         totaltickcount = totaltickcount + 1
@@ -57,13 +57,13 @@ Public Class Form10
 
                 tickcount2 = 0
                 totaltickcount = 0
+                Timer1.Enabled = False
 
                 ' Style 1 shows OK and Cancel. A return of 1 means OK, and only then is ID
                 ' replaced.
                 If (MsgBox("Are you want to set the communication address of PC to the current device address", 1, "OK！") = 1) Then
                     ID = RS485ID
                 End If
-                Timer1.Enabled = False
                 Button1.Enabled = True
             End If
         End If
@@ -72,6 +72,7 @@ Public Class Form10
             Timer1.Enabled = False
             Button1.Enabled = True
             totaltickcount = 0
+            tickcount2 = 0
             MsgBox("Time out", MsgBoxStyle.Information, "Error！")
         End If
     End Sub

@@ -76,6 +76,10 @@ Public Class Form2
             MsgBox("The serial port is not opened or the serial port is abnormal！", MsgBoxStyle.Information, "Error！")
         Catch ex As UnauthorizedAccessException
             MsgBox("The serial port is not opened or the serial port is abnormal！", MsgBoxStyle.Information, "Error！")
+        Catch ex2 As IO.IOException
+            MsgBox("The serial port is not opened or the serial port is abnormal！", MsgBoxStyle.Information, "Error！")
+        Catch ex3 As ArgumentException
+            MsgBox("The serial port is not opened or the serial port is abnormal！", MsgBoxStyle.Information, "Error！")
         End Try
     End Sub
 End Class

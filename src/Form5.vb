@@ -36,7 +36,7 @@ Public Class Form5
     ''' drives this, not a data-received event, so a reply is seen at most one second late.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim bytelenth4 As Byte
+        Dim bytelenth4 As Integer
         tickcount2 = tickcount2 + 1
         totaltickcount = totaltickcount + 1
         bytelenth4 = Form1.SerialPort1.BytesToRead
@@ -185,12 +185,12 @@ Public Class Form5
                     CheckBox1.Checked = False
                 End If
 
-                ' Both counters are cleared before the message box, because the box blocks this
-                ' handler while the timer keeps running.
+                ' The timer is stopped before the message box, which would otherwise let it tick
+                ' on into a timeout while the box is open.
                 tickcount2 = 0
                 totaltickcount = 0
-                MsgBox("Read Successfully", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "OK！")
                 Timer1.Enabled = False
+                MsgBox("Read Successfully", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "OK！")
                 ' WRITE starts disabled, so this is where it first becomes usable: values must
                 ' have been read from the board once before they can be written.
                 Button1.Enabled = True
@@ -209,6 +209,7 @@ Public Class Form5
             Button2.Enabled = False
 
             totaltickcount = 0
+            tickcount2 = 0
             MsgBox("Overtime", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Error！")
         End If
     End Sub
@@ -475,15 +476,15 @@ Public Class Form5
     End Sub
 
     ''' <summary>
-    ''' Checks every field in screen order and stops at the first empty or out-of-range one, with
-    ''' nothing sent. The -40 to 200 range equals the raw 0 to 2400 span of the encoding used on
-    ''' read.
+    ''' Checks every field in screen order and stops at the first empty, non-numeric or
+    ''' out-of-range one, with nothing sent. The -40 to 200 range equals the raw 0 to 2400 span of
+    ''' the encoding used on read.
     ''' </summary>
     Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim inputvalue As Single
-        ' An empty field is reported before any conversion, so CSng is never given an empty
-        ' string.
-        If TextBox33.Text <> "" Then
+        ' A field that is empty or holds no number, such as a lone minus sign or dot, is reported
+        ' before any conversion, so CSng is never given text it cannot convert.
+        If IsNumeric(TextBox33.Text) Then
             inputvalue = CSng(TextBox33.Text)
             If (inputvalue < -40 Or inputvalue > 200) Then
                 MsgBox("Charge HT Warning Value out of gauge(-40~200)", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Error！")
@@ -494,7 +495,7 @@ Public Class Form5
             Exit Sub
         End If
 
-        If TextBox4.Text <> "" Then
+        If IsNumeric(TextBox4.Text) Then
             inputvalue = CSng(TextBox4.Text)
             If (inputvalue < -40 Or inputvalue > 200) Then
                 MsgBox("Charge HT Protecting Value out of gauge(-40~200)", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Error！")
@@ -505,7 +506,7 @@ Public Class Form5
             Exit Sub
         End If
 
-        If TextBox31.Text <> "" Then
+        If IsNumeric(TextBox31.Text) Then
             inputvalue = CSng(TextBox31.Text)
             If (inputvalue < -40 Or inputvalue > 200) Then
                 MsgBox("Charge HT Recovery Value out of gauge(-40~200)", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Error！")
@@ -516,7 +517,7 @@ Public Class Form5
             Exit Sub
         End If
 
-        If TextBox29.Text <> "" Then
+        If IsNumeric(TextBox29.Text) Then
             inputvalue = CSng(TextBox29.Text)
             If (inputvalue < -40 Or inputvalue > 200) Then
                 MsgBox("Charge LT Warning Value out of gauge(-40~200)", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Error！")
@@ -527,7 +528,7 @@ Public Class Form5
             Exit Sub
         End If
 
-        If TextBox2.Text <> "" Then
+        If IsNumeric(TextBox2.Text) Then
             inputvalue = CSng(TextBox2.Text)
             If (inputvalue < -40 Or inputvalue > 200) Then
                 MsgBox("Charge LT Protecting Value out of gauge(-40~200)", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Error！")
@@ -538,7 +539,7 @@ Public Class Form5
             Exit Sub
         End If
 
-        If TextBox27.Text <> "" Then
+        If IsNumeric(TextBox27.Text) Then
             inputvalue = CSng(TextBox27.Text)
             If (inputvalue < -40 Or inputvalue > 200) Then
                 MsgBox("Charge LT Recovery Value out of gauge(-40~200)", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Error！")
@@ -549,7 +550,7 @@ Public Class Form5
             Exit Sub
         End If
 
-        If TextBox32.Text <> "" Then
+        If IsNumeric(TextBox32.Text) Then
             inputvalue = CSng(TextBox32.Text)
             If (inputvalue < -40 Or inputvalue > 200) Then
                 MsgBox("Discharge HT Warning Value out of gauge(-40~200)", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Error！")
@@ -560,7 +561,7 @@ Public Class Form5
             Exit Sub
         End If
 
-        If TextBox3.Text <> "" Then
+        If IsNumeric(TextBox3.Text) Then
             inputvalue = CSng(TextBox3.Text)
             If (inputvalue < -40 Or inputvalue > 200) Then
                 MsgBox("Discharge HT Protecting Value out of gauge(-40~200)", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Error！")
@@ -571,7 +572,7 @@ Public Class Form5
             Exit Sub
         End If
 
-        If TextBox30.Text <> "" Then
+        If IsNumeric(TextBox30.Text) Then
             inputvalue = CSng(TextBox30.Text)
             If (inputvalue < -40 Or inputvalue > 200) Then
                 MsgBox("Discharge HT Recovery Value out of gauge(-40~200)", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Error！")
@@ -582,7 +583,7 @@ Public Class Form5
             Exit Sub
         End If
 
-        If TextBox28.Text <> "" Then
+        If IsNumeric(TextBox28.Text) Then
             inputvalue = CSng(TextBox28.Text)
             If (inputvalue < -40 Or inputvalue > 200) Then
                 MsgBox("Discharge LT Warning Value out of gauge(-40~200)", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Error！")
@@ -593,7 +594,7 @@ Public Class Form5
             Exit Sub
         End If
 
-        If TextBox1.Text <> "" Then
+        If IsNumeric(TextBox1.Text) Then
             inputvalue = CSng(TextBox1.Text)
             If (inputvalue < -40 Or inputvalue > 200) Then
                 MsgBox("Discharge LT Protecting Value out of gauge(-40~200)", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Error！")
@@ -604,7 +605,7 @@ Public Class Form5
             Exit Sub
         End If
 
-        If TextBox26.Text <> "" Then
+        If IsNumeric(TextBox26.Text) Then
             inputvalue = CSng(TextBox26.Text)
             If (inputvalue < -40 Or inputvalue > 200) Then
                 MsgBox("Discharge LT Recovery Value out of gauge(-40~200)", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Error！")
@@ -615,7 +616,7 @@ Public Class Form5
             Exit Sub
         End If
 
-        If TextBox7.Text <> "" Then
+        If IsNumeric(TextBox7.Text) Then
             inputvalue = CSng(TextBox7.Text)
             If (inputvalue < -40 Or inputvalue > 200) Then
                 MsgBox("MOSFET  HT Warning Value out of gauge(-40~200)", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Error！")
@@ -626,7 +627,7 @@ Public Class Form5
             Exit Sub
         End If
 
-        If TextBox5.Text <> "" Then
+        If IsNumeric(TextBox5.Text) Then
             inputvalue = CSng(TextBox5.Text)
             If (inputvalue < -40 Or inputvalue > 200) Then
                 MsgBox("MOSFET  HT Protecting Value out of gauge(-40~200)", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Error！")
@@ -637,7 +638,7 @@ Public Class Form5
             Exit Sub
         End If
 
-        If TextBox6.Text <> "" Then
+        If IsNumeric(TextBox6.Text) Then
             inputvalue = CSng(TextBox6.Text)
             If (inputvalue < -40 Or inputvalue > 200) Then
                 MsgBox("MOSFET HT Recovery Value out of gauge(-40~200)", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Error！")
@@ -650,7 +651,7 @@ Public Class Form5
 
         ' The heater start and stop points have a narrower upper limit of 30 ℃ than the other
         ' thresholds.
-        If TextBox10.Text <> "" Then
+        If IsNumeric(TextBox10.Text) Then
             inputvalue = CSng(TextBox10.Text)
             If (inputvalue < -40 Or inputvalue > 30) Then
                 MsgBox("Heater Start at out of gauge(-40~30)", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Error！")
@@ -661,7 +662,7 @@ Public Class Form5
             Exit Sub
         End If
 
-        If TextBox8.Text <> "" Then
+        If IsNumeric(TextBox8.Text) Then
             inputvalue = CSng(TextBox8.Text)
             If (inputvalue < -40 Or inputvalue > 30) Then
                 MsgBox("Heater Stop at out of gauge(-40~30)", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Error！")

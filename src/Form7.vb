@@ -38,6 +38,9 @@ Public Class Form7
             ' Byte 1 of each reply must echo buscmd, so it is set before the first send.
             buscmd = 2
             flashaddress = 0
+            ' An earlier update that ended in Overtime leaves both counters at its last values.
+            tickcount3 = 0
+            repeattime = 0
 
             Form1.Sendcmd(flashaddress, 2, 64)
             Timer1.Enabled = True
@@ -47,7 +50,7 @@ Public Class Form7
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim bytesread As Byte
+        Dim bytesread As Integer
 
         bytesread = Form1.SerialPort1.BytesToRead
         ' A reply frame is exactly 8 bytes; more means mixed data, so it is dropped and this tick
@@ -101,9 +104,9 @@ Public Class Form7
                 tickcount3 = 0
                 repeattime = repeattime + 1
                 If repeattime > 3000 Then
-                    MsgBox("Overtime", 0 + 64, "Error！")
                     Timer1.Enabled = False
                     Me.Button1.Enabled = True
+                    MsgBox("Overtime", 0 + 64, "Error！")
 
                 Else
 

@@ -22,7 +22,7 @@ Public Class Form9
         ' path.
         Filepath = Application.StartupPath + "\" + Format(Now, "yyyyMMddHHmmss") + ".CSV"
 
-        Dim objAppExcel As Excel.Application = New Excel.ApplicationClass
+        Dim objAppExcel As Excel.Application
         Dim objBooks As Excel.Workbook
         Dim objSheet As Excel.Worksheet
         Dim objValues, objStrValues As System.Array
@@ -99,9 +99,8 @@ Public Class Form9
             ' Every grid row is copied into the array.
             For iRowIndex = 0 To DataGridView1.RowCount - 1
                 For iColumnIndex = 0 To DataGridView1.ColumnCount - 1
-                    ' A cell holding Nothing makes ToString throw, and the Catch then shows the
-                    ' message with nothing saved.
-                    objStrValues.SetValue(DataGridView1.Rows(iRowIndex).Cells(iColumnIndex).Value.ToString, iRowIndex, iColumnIndex)
+                    ' A cell holding Nothing is written as an empty string.
+                    objStrValues.SetValue(CStr(DataGridView1.Rows(iRowIndex).Cells(iColumnIndex).Value), iRowIndex, iColumnIndex)
                 Next iColumnIndex
             Next iRowIndex
 
@@ -114,7 +113,7 @@ Public Class Form9
             ' The count is shown before SaveAs, so it appears even if saving then fails.
             MsgBox("There are" & count & "data：" + Filepath + "", 0, "Info")
 
-            objBooks.SaveAs(Filepath)
+            objBooks.SaveAs(Filepath, Excel.XlFileFormat.xlCSV)
             objSheet = Nothing
             objBooks.Close()
             objBooks = Nothing
@@ -122,6 +121,10 @@ Public Class Form9
             objAppExcel = Nothing
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            ' After a failure Excel is still running with the book open; it is ended unsaved.
+            If objBooks IsNot Nothing Then objBooks.Close(False)
+            If objAppExcel IsNot Nothing Then objAppExcel.Quit()
         End Try
 
     End Sub

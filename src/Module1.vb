@@ -33,11 +33,12 @@ Module Module1
     End Function
 
     ''' <summary>
-    ''' Says "Data cannot be empty", as Form5 does before a write, when one of the boxes is empty.
+    ''' Says "Data cannot be empty", as Form5 does before a write, when one of the boxes is empty or
+    ''' holds no number, which Form1.Sendcmd could not convert.
     ''' </summary>
     Public Function EmptyBox(ByVal ParamArray boxes() As TextBox) As Boolean
         For Each box As TextBox In boxes
-            If box.Text = "" Then
+            If Not IsNumeric(box.Text) Then
                 MsgBox("Data cannot be empty", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Error！")
                 Return True
             End If

@@ -93,7 +93,7 @@ Public Class DialogTests
     End Sub
 
     <Test>
-    Public Sub TemperatureDialogRefusesAnOutOfRangeValueAndLetters()
+    Public Sub TemperatureDialogRefusesAnOutOfRangeValueLettersAndALoneMinus()
         Dim key = Function(box As TextBox, c As Char)
                       Dim e As New KeyPressEventArgs(c)
                       GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {e})
@@ -108,6 +108,12 @@ Public Class DialogTests
                       F.Form5.Button2.PerformClick()
                   End Sub),
               Said("Charge HT Warning Value out of gauge(-40~200)"),
+              Act(Sub()
+                      F.Form5.TextBox33.Text = "55.0"
+                      F.Form5.TextBox29.Text = "-"
+                      F.Form5.Button2.PerformClick()
+                  End Sub),
+              Said("Data cannot be empty"),
               Act(Sub() F.Form5.Close()))
     End Sub
 
@@ -155,6 +161,31 @@ Public Class DialogTests
               Said("Update Successfully"))
         Assert.That(F.Form7.Label2.Text, [Is].EqualTo("100%"))
         Assert.That(File.ReadAllBytes(ImagePath), [Is].EqualTo(image))
+    End Sub
+
+    ''' <summary>
+    ''' Overtime comes after 3001 unanswered resends, about two hours, so the counters are given the
+    ''' values it leaves before the update is started again on a silent line.
+    ''' </summary>
+    <Test>
+    Public Sub FirmwareUpdateStartedAgainAfterOvertimeResendsTheFirstBlock()
+        Reconnect(Nothing)
+        Dim swg = Path.Combine(Folder, "update.swg")
+        File.WriteAllBytes(swg, New Byte(127) {})
+        Using boardEnd As New IO.Ports.SerialPort(Path.Combine(Folder, "board"))
+            boardEnd.Open()
+            Drive(Sub() F.Form1.在线更新ToolStripMenuItem.PerformClick(),
+                  Act(Sub()
+                          GetType(TORSABEX.Form7).GetField("repeattime", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(F.Form7, 3001)
+                          F.Form7.OpenFileDialog1.FileName = swg
+                          F.Form7.Button1.PerformClick()
+                      End Sub),
+                  Function()
+                      Assert.That(Messages, [Is].Empty)
+                      Return boardEnd.BytesToRead >= 2 * 137
+                  End Function,
+                  Act(Sub() F.Form7.Close()))
+        End Using
     End Sub
 
     <Test>

@@ -7,7 +7,7 @@ Public Class MonitorTests
     Inherits ProgramTest
 
     <Test>
-    Public Sub ComSetupListsThePortOpensItAndRefusesEmptyAndRepeatedOpens()
+    Public Sub ComSetupListsThePortOpensItAndRefusesEmptyRepeatedAndMissingPorts()
         Assert.That(F.Form1.Button1.Enabled And F.Form1.参数设置ToolStripMenuItem.Enabled And F.Form1.地址设置ToolStripMenuItem.Enabled)
         Drive(Sub() F.Form1.窗口设置ToolStripMenuItem.PerformClick(),
               Act(Sub()
@@ -16,6 +16,14 @@ Public Class MonitorTests
                       F.Form2.Button1.PerformClick()
                       Assert.That(F.Form2.Visible And Messages.Count = 0)
                       F.Form2.ComboBox1.Text = "/dev/ttyUSB0"
+                      F.Form2.Button1.PerformClick()
+                  End Sub),
+              Said("The serial port is not opened or the serial port is abnormal！"),
+              Act(Sub() F.Form2.Close()))
+        NewMainWindow()
+        Drive(Sub() F.Form1.窗口设置ToolStripMenuItem.PerformClick(),
+              Act(Sub()
+                      F.Form2.ComboBox1.Text = Path.Combine(Folder, "no-such-port")
                       F.Form2.Button1.PerformClick()
                   End Sub),
               Said("The serial port is not opened or the serial port is abnormal！"),
@@ -37,10 +45,11 @@ Public Class MonitorTests
     End Sub
 
     <Test>
-    Public Sub BmsAddressRefusesEmptyAndOutOfRangeAndTakesAValidOne()
+    Public Sub BmsAddressRefusesEmptyNonNumericAndOutOfRangeAndTakesAValidOne()
         Drive(Sub()
               End Sub,
               Act(Sub() F.Form1.TextBox86.Text = ""), Said("数据不能为空"),
+              Act(Sub() F.Form1.TextBox86.Text = "-"), Said("数据不能为空"),
               Act(Sub() F.Form1.TextBox86.Text = "0"), Said("地址超限，请重新输入(1~254)"),
               Act(Sub() F.Form1.TextBox86.Text = "300"), Said("地址超限，请重新输入(1~254)"),
               Act(Sub() F.Form1.TextBox86.Text = "7"))
@@ -83,6 +92,7 @@ Public Class MonitorTests
         Assert.That(lines.Length, [Is].EqualTo(count + 1))
         StringAssert.StartsWith("序号,时间,总电压,电流,SOC,容量,", lines(0))
         StringAssert.StartsWith(count & ",", lines(count))
+        Assert.That(Microsoft.Office.Interop.Excel.Application.Running, [Is].EqualTo(0), "Excel left running")
     End Sub
 
     <Test>

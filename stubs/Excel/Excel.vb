@@ -1,15 +1,27 @@
 ' Stand-in for Microsoft.Office.Interop.Excel: there is no Excel and no COM here. It holds only the
 ' members that the program calls. A workbook keeps its cells in memory, and SaveAs writes them to
-' the path as comma-separated UTF-8 text, one line a row; the formatting members only hold their
-' value.
+' the path as comma-separated UTF-8 text, one line a row, the one format it has (xlCSV); the
+' formatting members only hold their value. Running counts the instances not yet quit, as Excel
+' processes would be.
 Namespace Microsoft.Office.Interop.Excel
 
     Public Class Application
         Public ReadOnly Property Workbooks As New Workbooks()
+        Public Shared Property Running As Integer
+
+        Public Sub New()
+            Running += 1
+        End Sub
 
         Public Sub Quit()
+            Running -= 1
         End Sub
     End Class
+
+    Public Enum XlFileFormat
+        xlCSV = 6
+        xlWorkbookDefault = 51
+    End Enum
 
     ''' <summary>
     ''' The class that CreateObject("Excel.Application") finds by its ProgId.
@@ -30,8 +42,10 @@ Namespace Microsoft.Office.Interop.Excel
 
         ''' <summary>
         ''' Writes the first sheet's cells from A1 to the last row and column that hold a value.
+        ''' Excel's default workbook format is not written here, so any format but xlCSV is refused.
         ''' </summary>
-        Public Sub SaveAs(ByVal Filename As Object)
+        Public Sub SaveAs(ByVal Filename As Object, Optional ByVal FileFormat As Object = XlFileFormat.xlWorkbookDefault)
+            If FileFormat <> XlFileFormat.xlCSV Then Throw New NotSupportedException("Only xlCSV is written by this stand-in.")
             Dim sheet As Worksheet = Worksheets(1)
             Dim lastRow, lastColumn As Integer
             For Each key In sheet.Values.Keys
@@ -56,7 +70,7 @@ Namespace Microsoft.Office.Interop.Excel
             Return """" & value.Replace("""", """""") & """"
         End Function
 
-        Public Sub Close()
+        Public Sub Close(Optional ByVal SaveChanges As Object = Nothing)
         End Sub
     End Class
 
