@@ -25,7 +25,7 @@ Partial Public Class Form1
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim tmpi, tmpj As Integer
         Dim tempstrings As String
-        Dim excould As Range
+        Dim xlRange As Range
         Try
             bytlen = SerialPort1.BytesToRead       '读串口的数据长度
             ' The bar alternates between 0 and the byte count as a sign that polling is active.
@@ -284,19 +284,19 @@ Partial Public Class Form1
                                 ' The grid is copied into one 2-D string array and written with a
                                 ' single Value2 assignment, which avoids a COM call per cell. The
                                 ' array is indexed (row, column) from 0.
-                                Dim tempreason As Array = Array.CreateInstance(GetType(String), Form9.DataGridView1.RowCount, Form9.DataGridView1.ColumnCount)
+                                Dim cellValues As Array = Array.CreateInstance(GetType(String), Form9.DataGridView1.RowCount, Form9.DataGridView1.ColumnCount)
                                 ' Every grid row is copied; a cell holding Nothing is written as an
                                 ' empty string.
                                 For k = 0 To Form9.DataGridView1.RowCount - 1
                                     For col = 0 To Form9.DataGridView1.ColumnCount - 1
-                                        tempreason.SetValue(CStr(Form9.DataGridView1.Rows(k).Cells(col).Value), k, col)
+                                        cellValues.SetValue(CStr(Form9.DataGridView1.Rows(k).Cells(col).Value), k, col)
                                     Next
                                 Next
                                 ' The range starts at row 2 under the header and spans RowCount
                                 ' rows by ColumnCount columns. That is the same shape as the
                                 ' array, so each array element lands in one cell.
-                                excould = xlSheet.Range(xlSheet.Cells(2, 1), xlSheet.Cells(Form9.DataGridView1.RowCount + 1, Form9.DataGridView1.ColumnCount))
-                                excould.Value2 = tempreason
+                                xlRange = xlSheet.Range(xlSheet.Cells(2, 1), xlSheet.Cells(Form9.DataGridView1.RowCount + 1, Form9.DataGridView1.ColumnCount))
+                                xlRange.Value2 = cellValues
                                 ' The workbook is closed before Quit so that Excel exits without
                                 ' an open book.
                                 xlBook.SaveAs(newFileName, XlFileFormat.xlCSV)

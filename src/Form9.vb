@@ -29,7 +29,7 @@ Public Class Form9
         Dim iRowCount, iColumnCount As Integer
         Dim iRowIndex, iColumnIndex As Integer
         Dim objRange As Excel.Range
-        dim count as integer
+        Dim count As Integer
         Try
             objAppExcel = CType(CreateObject("Excel.Application"), Excel.Application)
             objBooks = objAppExcel.Workbooks.Add
