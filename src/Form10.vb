@@ -59,9 +59,8 @@ Public Class Form10
                 totaltickcount = 0
                 Timer1.Enabled = False
 
-                ' Style 1 shows OK and Cancel. A return of 1 means OK, and only then is ID
-                ' replaced.
-                If (MsgBox("Are you want to set the communication address of PC to the current device address", 1, "OK！") = 1) Then
+                ' Only OK replaces ID; Cancel keeps it.
+                If (MsgBox("Are you want to set the communication address of PC to the current device address", MsgBoxStyle.OkCancel, "OK！") = MsgBoxResult.Ok) Then
                     ID = RS485ID
                 End If
                 Button1.Enabled = True

@@ -93,7 +93,7 @@ Public Class Form7
                 Timer1.Enabled = False
                 Me.Button1.Enabled = True
                 Me.Close()
-                MsgBox("Update Successfully", 0 + 64, "OK！")
+                MsgBox("Update Successfully", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "OK！")
 
             End If
         Else
@@ -106,7 +106,7 @@ Public Class Form7
                 If repeattime > 3000 Then
                     Timer1.Enabled = False
                     Me.Button1.Enabled = True
-                    MsgBox("Overtime", 0 + 64, "Error！")
+                    MsgBox("Overtime", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "Error！")
 
                 Else
 

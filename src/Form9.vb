@@ -11,7 +11,7 @@ Public Class Form9
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' An empty grid would give a zero-row array and range, so export stops here.
         If DataGridView1.Rows.Count = 0 Then
-            MsgBox("No data in the list！", 0, "Info！")
+            MsgBox("No data in the list！", MsgBoxStyle.OkOnly, "Info！")
             Exit Sub
         End If
 
@@ -111,7 +111,7 @@ Public Class Form9
             ' cell.
             objRange.Value2 = objStrValues
             ' The count is shown before SaveAs, so it appears even if saving then fails.
-            MsgBox("There are" & count & "data：" + Filepath + "", 0, "Info")
+            MsgBox("There are" & count & "data：" + Filepath, MsgBoxStyle.OkOnly, "Info")
 
             objBooks.SaveAs(Filepath, Excel.XlFileFormat.xlCSV)
             objSheet = Nothing
