@@ -1,8 +1,7 @@
 Imports Microsoft.Office.Interop
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
-    Function crc16(ByRef cmdstring() As Byte, ByVal j As Int32)
+    Sub crc16(ByRef cmdstring() As Byte, ByVal j As Int32)
         Dim crc As Int32 = &HFFFF, i As Int32, k As Int32, e As Int32
         ' Inclusive bound: j is the last byte's index, not a count.
         For k = 0 To j
@@ -24,6 +23,6 @@ Partial Public Class Form1
         ' The CRC's low-order byte goes into HiByte, the high-order byte into LoByte.
         HiByte = crc And &HFF
         LoByte = (crc And &HFF00) / 256
-    End Function
+    End Sub
 
 End Class

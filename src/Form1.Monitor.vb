@@ -5,7 +5,6 @@ Imports Microsoft.Office
 Imports Microsoft.Office.Interop
 Imports Microsoft.Office.Interop.Excel
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     Dim bytlen As Integer
     Dim recBuf(260) As Byte
@@ -196,7 +195,6 @@ Partial Public Class Form1
                                 BI_RealV = BI_RealV / 10
                             Else
                                 BI_RealV = BI_Real
-                                BI_RealV = BI_RealV
                                 BI_RealV = BI_RealV / 10
                             End If
                             ' The grid stores the signed value, with no separate sign.

@@ -1,7 +1,6 @@
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
-    Public Function Sendcmd(ByVal myaddress As Integer, ByVal mycmd As Byte, ByVal mylength As Byte)
+    Public Sub Sendcmd(ByVal myaddress As Integer, ByVal mycmd As Byte, ByVal mylength As Byte)
         Dim TempH, Templ As Byte
         Dim JiaAddr, I As Integer
         Dim Num As Single
@@ -639,5 +638,5 @@ Partial Public Class Form1
         End Try
 
 
-    End Function
+    End Sub
 End Class

@@ -1,7 +1,6 @@
 Imports Microsoft.Office.Interop
 Imports System.IO.Ports
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents Label51 As System.Windows.Forms.Label
     Friend WithEvents TextBox50 As System.Windows.Forms.TextBox

@@ -16,7 +16,7 @@ Public Class Form7
         OpenFileDialog1.RestoreDirectory = True
         If OpenFileDialog1.ShowDialog = DialogResult.OK Then
             ' Unwritten flash bytes keep the erased value 0xFF; only file bytes overwrite them.
-            For i As Integer = 0 To 49151 Step 1
+            For i As Integer = 0 To 49151
                 flashback(i) = &HFF
             Next
             Label1.Text = "File Loading..."
@@ -86,7 +86,7 @@ Public Class Form7
                 programdata = flashaddress
                 programdata = programdata * 100
                 ' For example, block 192 gives 19200 / 384 = 50%.
-                programdata = CInt(programdata / 384)
+                programdata = programdata / 384
                 Label2.Text = CStr(programdata) & "%"
                 Form1.Sendcmd(flashaddress, 2, 64)
             Else

@@ -25,13 +25,13 @@ Public Class Form9
         Dim objAppExcel As Excel.Application
         Dim objBooks As Excel.Workbook
         Dim objSheet As Excel.Worksheet
-        Dim objValues, objStrValues As System.Array
-        Dim iRowCount, iColumnCount As Integer
+        Dim objStrValues As System.Array
+        Dim iColumnCount As Integer
         Dim iRowIndex, iColumnIndex As Integer
         Dim objRange As Excel.Range
         Dim count As Integer
         Try
-            objAppExcel = CType(CreateObject("Excel.Application"), Excel.Application)
+            objAppExcel = CreateObject("Excel.Application")
             objBooks = objAppExcel.Workbooks.Add
             objSheet = objBooks.Worksheets(1)
             objSheet.Columns.AutoFit()
