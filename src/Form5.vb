@@ -232,11 +232,11 @@ Public Class Form5
     End Sub
 
     ''' <summary>
-    ''' Accepts digits, backspace (Chr(8)) and one decimal point. The minus sign is refused, so only
+    ''' Accepts digits, backspace and one decimal point. The minus sign is refused, so only
     ''' non-negative values can be typed here.
     ''' </summary>
     Private Sub TextBox33_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox33.KeyPress
-        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or e.KeyChar = "." Then
+        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = ControlChars.Back) Or e.KeyChar = "." Then
             If (e.KeyChar = ".") And InStr(TextBox33.Text, ".") > 0 Then
                 e.Handled = True
             Else
@@ -248,7 +248,7 @@ Public Class Form5
     End Sub
 
     Private Sub TextBox4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
-        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or e.KeyChar = "." Then
+        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = ControlChars.Back) Or e.KeyChar = "." Then
             If (e.KeyChar = ".") And InStr(TextBox4.Text, ".") > 0 Then
                 e.Handled = True
             Else
@@ -260,7 +260,7 @@ Public Class Form5
     End Sub
 
     Private Sub TextBox31_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox31.KeyPress
-        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or e.KeyChar = "." Then
+        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = ControlChars.Back) Or e.KeyChar = "." Then
             If (e.KeyChar = ".") And InStr(TextBox31.Text, ".") > 0 Then
                 e.Handled = True
             Else
@@ -276,7 +276,7 @@ Public Class Form5
     ''' below zero can be typed. The minus can be placed at any position.
     ''' </summary>
     Private Sub TextBox29_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox29.KeyPress
-        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Then
+        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Then
             If (e.KeyChar = ".") And InStr(TextBox29.Text, ".") > 0 Then
                 e.Handled = True
             ElseIf e.KeyChar = "-" And InStr(TextBox29.Text, "-") > 0 Then
@@ -290,7 +290,7 @@ Public Class Form5
     End Sub
 
     Private Sub TextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox2.KeyPress
-        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Then
+        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Then
             If (e.KeyChar = ".") And InStr(TextBox2.Text, ".") > 0 Then
                 e.Handled = True
             ElseIf e.KeyChar = "-" And InStr(TextBox2.Text, "-") > 0 Then
@@ -304,7 +304,7 @@ Public Class Form5
     End Sub
 
     Private Sub TextBox27_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox27.KeyPress
-        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Then
+        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Then
             If (e.KeyChar = ".") And InStr(TextBox27.Text, ".") > 0 Then
                 e.Handled = True
             ElseIf e.KeyChar = "-" And InStr(TextBox27.Text, "-") > 0 Then
@@ -318,7 +318,7 @@ Public Class Form5
     End Sub
 
     Private Sub TextBox32_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox32.KeyPress
-        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or e.KeyChar = "." Then
+        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = ControlChars.Back) Or e.KeyChar = "." Then
             If (e.KeyChar = ".") And InStr(TextBox32.Text, ".") > 0 Then
                 e.Handled = True
             Else
@@ -330,7 +330,7 @@ Public Class Form5
     End Sub
 
     Private Sub TextBox3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox3.KeyPress
-        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or e.KeyChar = "." Then
+        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = ControlChars.Back) Or e.KeyChar = "." Then
             If (e.KeyChar = ".") And InStr(TextBox3.Text, ".") > 0 Then
                 e.Handled = True
             Else
@@ -342,7 +342,7 @@ Public Class Form5
     End Sub
 
     Private Sub TextBox30_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox30.KeyPress
-        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or e.KeyChar = "." Then
+        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = ControlChars.Back) Or e.KeyChar = "." Then
             If (e.KeyChar = ".") And InStr(TextBox30.Text, ".") > 0 Then
                 e.Handled = True
             Else
@@ -354,7 +354,7 @@ Public Class Form5
     End Sub
 
     Private Sub TextBox28_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox28.KeyPress
-        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Then
+        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Then
             If (e.KeyChar = ".") And InStr(TextBox28.Text, ".") > 0 Then
                 e.Handled = True
             ElseIf e.KeyChar = "-" And InStr(TextBox28.Text, "-") > 0 Then
@@ -368,7 +368,7 @@ Public Class Form5
     End Sub
 
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
-        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Then
+        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Then
             If (e.KeyChar = ".") And InStr(TextBox1.Text, ".") > 0 Then
                 e.Handled = True
             ElseIf e.KeyChar = "-" And InStr(TextBox1.Text, "-") > 0 Then
@@ -382,7 +382,7 @@ Public Class Form5
     End Sub
 
     Private Sub TextBox26_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox26.KeyPress
-        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Then
+        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Then
             If (e.KeyChar = ".") And InStr(TextBox26.Text, ".") > 0 Then
                 e.Handled = True
             ElseIf e.KeyChar = "-" And InStr(TextBox26.Text, "-") > 0 Then
@@ -396,7 +396,7 @@ Public Class Form5
     End Sub
 
     Private Sub TextBox7_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox7.KeyPress
-        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or e.KeyChar = "." Then
+        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = ControlChars.Back) Or e.KeyChar = "." Then
             If (e.KeyChar = ".") And InStr(TextBox7.Text, ".") > 0 Then
                 e.Handled = True
             Else
@@ -408,7 +408,7 @@ Public Class Form5
     End Sub
 
     Private Sub TextBox5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox5.KeyPress
-        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or e.KeyChar = "." Then
+        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = ControlChars.Back) Or e.KeyChar = "." Then
             If (e.KeyChar = ".") And InStr(TextBox5.Text, ".") > 0 Then
                 e.Handled = True
             Else
@@ -420,7 +420,7 @@ Public Class Form5
     End Sub
 
     Private Sub TextBox6_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox6.KeyPress
-        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or e.KeyChar = "." Then
+        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = ControlChars.Back) Or e.KeyChar = "." Then
             If (e.KeyChar = ".") And InStr(TextBox6.Text, ".") > 0 Then
                 e.Handled = True
             Else
@@ -432,7 +432,7 @@ Public Class Form5
     End Sub
 
     Private Sub TextBox10_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox10.KeyPress
-        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Then
+        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Then
             If (e.KeyChar = ".") And InStr(TextBox10.Text, ".") > 0 Then
                 e.Handled = True
             ElseIf e.KeyChar = "-" And InStr(TextBox10.Text, "-") > 0 Then
@@ -446,7 +446,7 @@ Public Class Form5
     End Sub
 
     Private Sub TextBox8_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox8.KeyPress
-        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = Chr(8)) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Then
+        If Char.IsDigit(e.KeyChar) Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = ".") Or (e.KeyChar = "-") Then
             If (e.KeyChar = ".") And InStr(TextBox8.Text, ".") > 0 Then
                 e.Handled = True
             ElseIf e.KeyChar = "-" And InStr(TextBox8.Text, "-") > 0 Then
